@@ -51,9 +51,16 @@ Partial Class Triangulo
         Me.optBCA = New System.Windows.Forms.RadioButton
         Me.optABC = New System.Windows.Forms.RadioButton
         Me.ToolTip = New System.Windows.Forms.ToolTip(Me.components)
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
+        Me.ファイルFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.リセットRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.終了XToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ヘルプHToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.バージョン情報AToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.fraInput.SuspendLayout()
         Me.fraTriangle.SuspendLayout()
         Me.fraPosition.SuspendLayout()
+        Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'txtSideA
@@ -244,7 +251,7 @@ Partial Class Triangulo
         Me.fraInput.Controls.Add(Me.lblIncircle)
         Me.fraInput.Controls.Add(Me.lblCircumcircle)
         Me.fraInput.Controls.Add(Me.lblAngleC)
-        Me.fraInput.Location = New System.Drawing.Point(12, 12)
+        Me.fraInput.Location = New System.Drawing.Point(12, 36)
         Me.fraInput.Name = "fraInput"
         Me.fraInput.Size = New System.Drawing.Size(402, 93)
         Me.fraInput.TabIndex = 19
@@ -258,7 +265,7 @@ Partial Class Triangulo
         Me.fraTriangle.Controls.Add(Me.optASA)
         Me.fraTriangle.Controls.Add(Me.optSAS)
         Me.fraTriangle.Controls.Add(Me.optSSS)
-        Me.fraTriangle.Location = New System.Drawing.Point(12, 111)
+        Me.fraTriangle.Location = New System.Drawing.Point(12, 135)
         Me.fraTriangle.Name = "fraTriangle"
         Me.fraTriangle.Size = New System.Drawing.Size(402, 40)
         Me.fraTriangle.TabIndex = 20
@@ -304,7 +311,7 @@ Partial Class Triangulo
         '
         'cmdCalculate
         '
-        Me.cmdCalculate.Location = New System.Drawing.Point(176, 203)
+        Me.cmdCalculate.Location = New System.Drawing.Point(176, 227)
         Me.cmdCalculate.Name = "cmdCalculate"
         Me.cmdCalculate.Size = New System.Drawing.Size(116, 23)
         Me.cmdCalculate.TabIndex = 22
@@ -314,7 +321,7 @@ Partial Class Triangulo
         '
         'cmdReset
         '
-        Me.cmdReset.Location = New System.Drawing.Point(298, 203)
+        Me.cmdReset.Location = New System.Drawing.Point(298, 227)
         Me.cmdReset.Name = "cmdReset"
         Me.cmdReset.Size = New System.Drawing.Size(116, 23)
         Me.cmdReset.TabIndex = 23
@@ -327,7 +334,7 @@ Partial Class Triangulo
         Me.fraPosition.Controls.Add(Me.optCAB)
         Me.fraPosition.Controls.Add(Me.optBCA)
         Me.fraPosition.Controls.Add(Me.optABC)
-        Me.fraPosition.Location = New System.Drawing.Point(12, 157)
+        Me.fraPosition.Location = New System.Drawing.Point(12, 181)
         Me.fraPosition.Name = "fraPosition"
         Me.fraPosition.Size = New System.Drawing.Size(402, 40)
         Me.fraPosition.TabIndex = 21
@@ -367,17 +374,60 @@ Partial Class Triangulo
         Me.optABC.Text = "A→B→C"
         Me.optABC.UseVisualStyleBackColor = True
         '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ファイルFToolStripMenuItem, Me.ヘルプHToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(426, 24)
+        Me.MenuStrip1.TabIndex = 24
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'ファイルFToolStripMenuItem
+        '
+        Me.ファイルFToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.リセットRToolStripMenuItem, Me.終了XToolStripMenuItem})
+        Me.ファイルFToolStripMenuItem.Name = "ファイルFToolStripMenuItem"
+        Me.ファイルFToolStripMenuItem.Size = New System.Drawing.Size(66, 20)
+        Me.ファイルFToolStripMenuItem.Text = "ファイル(&F)"
+        '
+        'リセットRToolStripMenuItem
+        '
+        Me.リセットRToolStripMenuItem.Name = "リセットRToolStripMenuItem"
+        Me.リセットRToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.リセットRToolStripMenuItem.Text = "リセット(&R)"
+        '
+        '終了XToolStripMenuItem
+        '
+        Me.終了XToolStripMenuItem.Name = "終了XToolStripMenuItem"
+        Me.終了XToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.終了XToolStripMenuItem.Text = "終了(&X)"
+        '
+        'ヘルプHToolStripMenuItem
+        '
+        Me.ヘルプHToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.バージョン情報AToolStripMenuItem})
+        Me.ヘルプHToolStripMenuItem.Name = "ヘルプHToolStripMenuItem"
+        Me.ヘルプHToolStripMenuItem.Size = New System.Drawing.Size(62, 20)
+        Me.ヘルプHToolStripMenuItem.Text = "ヘルプ(&H)"
+        '
+        'バージョン情報AToolStripMenuItem
+        '
+        Me.バージョン情報AToolStripMenuItem.Name = "バージョン情報AToolStripMenuItem"
+        Me.バージョン情報AToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.バージョン情報AToolStripMenuItem.Text = "バージョン情報(&A)"
+        '
         'Triangulo
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(426, 238)
+        Me.ClientSize = New System.Drawing.Size(426, 262)
         Me.Controls.Add(Me.cmdReset)
         Me.Controls.Add(Me.cmdCalculate)
         Me.Controls.Add(Me.fraPosition)
         Me.Controls.Add(Me.fraTriangle)
         Me.Controls.Add(Me.fraInput)
+        Me.Controls.Add(Me.MenuStrip1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MainMenuStrip = Me.MenuStrip1
         Me.MaximizeBox = False
         Me.Name = "Triangulo"
         Me.Text = "Triangulo"
@@ -387,7 +437,10 @@ Partial Class Triangulo
         Me.fraTriangle.PerformLayout()
         Me.fraPosition.ResumeLayout(False)
         Me.fraPosition.PerformLayout()
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
     Friend WithEvents txtSideA As System.Windows.Forms.TextBox
@@ -420,5 +473,11 @@ Partial Class Triangulo
     Friend WithEvents optBCA As System.Windows.Forms.RadioButton
     Friend WithEvents optABC As System.Windows.Forms.RadioButton
     Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ファイルFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents リセットRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 終了XToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ヘルプHToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents バージョン情報AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

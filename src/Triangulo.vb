@@ -159,15 +159,15 @@ Public Class Triangulo
         Reset()
     End Sub
 
-    Private Sub リセットRToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub リセットRToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles リセットRToolStripMenuItem.Click
         Reset()
     End Sub
 
-    Private Sub 終了XToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 終了XToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 終了XToolStripMenuItem.Click
         End
     End Sub
 
-    Private Sub バージョン情報AToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub バージョン情報AToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報AToolStripMenuItem.Click
         MsgBox("ソフト名：Triangulo v1.0.0.1" + vbCrLf + "製作者：dalralia" + vbCrLf + "製作日：H19.7.27", MsgBoxStyle.Information, "バージョン情報")
     End Sub
 End Class
